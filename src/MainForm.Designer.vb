@@ -930,7 +930,7 @@ Partial Public Class MainForm
         '
         'MainForm
         '
-        Me.ClientSize = New System.Drawing.Size(1030, 748)
+        Me.ClientSize = New System.Drawing.Size(240, 296)
         Me.Controls.Add(Me.pnlSleep)
         Me.Controls.Add(Me.pnlGraph)
         Me.Controls.Add(Me.pnlNotify)

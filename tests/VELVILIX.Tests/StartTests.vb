@@ -1,0 +1,36 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class StartTests
+
+    <Fact>
+    Public Sub HomeScreenStartsAloneWithTheSchedulesOfTheSettings()
+        Using Home As MainForm = UI.StartHome()
+            Assert.Equal(240, Home.ClientSize.Width)
+            Assert.Same(Home.pnlHome, UI.Front(Home))
+            Assert.Equal(New String() {"Exercise", "Weekday", "Weekend"}, Home.lbxSchedules.Items.Cast(Of String)().OrderBy(Function(s) s).ToArray())
+            Assert.Equal("Weekday", Home.CurrentSchedule)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TestFormShowsTheWeeklyGraph()
+        Using f As Form = Program.StartForm(New String() {"testForm"})
+            Assert.IsType(Of testForm)(f)
+            f.Show()
+            Application.DoEvents()
+            Dim Chart As Graph = f.Controls.OfType(Of Graph)().Single()
+            Assert.Equal(New Drawing.Rectangle(10, 70, 220, 180), Chart.Bounds)
+            Chart.DrawWeekly()
+            ' The target band, 90 to 150, is green; above and below it is yellow.
+            Using Shot As New Drawing.Bitmap(220, 180)
+                Using g As Drawing.Graphics = Drawing.Graphics.FromImage(Shot)
+                    g.CopyFromScreen(Chart.PointToScreen(Drawing.Point.Empty), Drawing.Point.Empty, Shot.Size)
+                End Using
+                Assert.Equal(Drawing.Color.Lime.ToArgb(), Shot.GetPixel(100, 60).ToArgb())
+                Assert.Equal(Drawing.Color.Yellow.ToArgb(), Shot.GetPixel(100, 25).ToArgb())
+                Assert.Equal(Drawing.Color.Yellow.ToArgb(), Shot.GetPixel(100, 100).ToArgb())
+            End Using
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,44 @@
+''' <summary>
+''' Helpers for driving the program's forms as a user would.
+''' </summary>
+Module UI
+
+    ''' <summary>Starts the home screen as Sub Main does, from the settings, and shows it.</summary>
+    Function StartHome() As MainForm
+        Dim Home As MainForm = CType(Program.StartForm(New String() {}), MainForm)
+        Home.Show()
+        Application.DoEvents()
+        Return Home
+    End Function
+
+    ''' <summary>The panel at the front of the visible area: the screen the user sees.</summary>
+    Function Front(ByVal f As Form) As Panel
+        Return f.Controls.OfType(Of Panel)().First(Function(p) p.Visible AndAlso p.Location.IsEmpty)
+    End Function
+
+    ''' <summary>
+    ''' Runs Act and answers the message boxes it opens, in turn, with the buttons named in Answers.
+    ''' Returns the text of each box; a box past the answers is closed unanswered.
+    ''' </summary>
+    Function Answering(ByVal Act As Action, ByVal ParamArray Answers() As String) As List(Of String)
+        Dim Said As New List(Of String)
+        Dim Clicker As New Timer With {.Interval = 20}
+        AddHandler Clicker.Tick,
+            Sub()
+                For Each Box As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    If Box.GetType().Name <> "MessageBoxForm" OrElse Not Box.Visible Then Continue For
+                    Said.Add(CStr(Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Box)))
+                    If Said.Count <= Answers.Length Then
+                        Box.Controls.OfType(Of Button)().First(Function(b) b.Text = Answers(Said.Count - 1)).PerformClick()
+                    Else
+                        Box.Close()
+                    End If
+                Next
+            End Sub
+        Clicker.Start()
+        Act()
+        Clicker.Dispose()
+        Return Said
+    End Function
+
+End Module
