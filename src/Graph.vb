@@ -17,7 +17,8 @@ Public Class Graph
     g.Clear(Color.White)
     'draw colors
     g.FillRectangle(New SolidBrush(Color.Lime), 15, 180 - Max, Me.Width - 15, Max - Min)
-    g.FillRectangle(New SolidBrush(Color.Yellow), 15, 20, Me.Width - 15, 180 - Max)
+    ' This ends at 180-Max, directly above the green band.
+    g.FillRectangle(New SolidBrush(Color.Yellow), 15, 20, Me.Width - 15, 180 - Max - 20)
     ' This starts at 180-Min, directly below the green band.
     g.FillRectangle(New SolidBrush(Color.Yellow), 15, 180 - Max + (Max - Min), Me.Width - 15, 30)
     ' draw the Y axis

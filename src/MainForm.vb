@@ -44,6 +44,8 @@ Partial Public Class MainForm
         Setup = SetupTwo
 
         CurrentSchedule = DailySchedule.DefaultSchedule
+        ' The message screen shows the doctor's address also when Send this Graph opens it.
+        tbxMessageEmail.Text = DoctorsInfo.Email
         Dim tempEn As System.Collections.IEnumerator = DailySchedule.Schedules.Keys.GetEnumerator
         While tempEn.MoveNext
             lbxSchedules.Items.Add(tempEn.Current)
@@ -51,6 +53,8 @@ Partial Public Class MainForm
 
         ' This is set only after all fields are assigned, which opens the carbs handler.
         Initialized = True
+        ' The designer's 40 was set before Initialized, so run the handler once to set the dose and buttons for it.
+        tbxCarbs_TextChanged(tbxCarbs, EventArgs.Empty)
 
         ' The home screen has no menu. The message and emergency screens restore it with ShowMenu.
         HideMenu()
@@ -106,7 +110,7 @@ Partial Public Class MainForm
         lblDose.Text = blah & " units"
         lblDoseLong.Text = 40 & " " & " grams of carbs times " & BolusRatio.Top & " / " & BolusRatio.Bottom
         ' Assigning a new value raises TextChanged, which recomputes the labels and sets the
-        ' Deliver and Down button states.
+        ' Deliver and Down button states. Text that is 40 already has them set for it since InitializeData.
         tbxCarbs.Text = 40
 
         ShowPanel(pnlEatMeal)
@@ -213,6 +217,8 @@ Partial Public Class MainForm
     'change schedule button
     Private Sub btnChangeSchedule_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChangeSchedule.Click
         lbxSchedules.SelectedItem = CurrentSchedule
+        ' A schedule selected already, as after a change, raises no SelectedIndexChanged.
+        lbxSchedules_SelectedIndexChanged(lbxSchedules, EventArgs.Empty)
         lblCurrentRate.Text = DailySchedule.Schedules.Item(lbxSchedules.SelectedItem) & " units/hour"
 
         ShowPanel(pnlSchedule)
@@ -221,11 +227,11 @@ Partial Public Class MainForm
     Private Sub btnSchedDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSchedDone.Click
         ' This guard covers the case where no schedule is selected.
         If lbxSchedules.SelectedIndex = -1 Then Exit Sub
-        CurrentSchedule = CType(lbxSchedules.SelectedItem, String)
 
         Dim msgresult As MsgBoxResult
         msgresult = MsgBox("Apply this schedule: " & vbCrLf & "New Schedule: " & lbxSchedules.SelectedItem & vbCrLf & "New Basal Rate: " & DailySchedule.Schedules.Item(lbxSchedules.SelectedItem), MsgBoxStyle.YesNoCancel, "Confirm Schedule Change")
         If msgresult = MsgBoxResult.Yes Then
+            CurrentSchedule = CType(lbxSchedules.SelectedItem, String)
             ShowPanel(pnlHome)
         End If
 
@@ -253,6 +259,7 @@ Partial Public Class MainForm
     'awake button
     Private Sub btnAwake_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAwake.Click
         MsgBox("Waking up... switching to default schedule.")
+        CurrentSchedule = DailySchedule.DefaultSchedule
         ShowPanel(pnlHome)
     End Sub
 
@@ -435,7 +442,8 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnNotify1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNotify1.Click
-        ShowPanel(pnlSchedule)
+        ' The schedule screen's current rate and selection are set by Change My Schedule.
+        btnChangeSchedule_Click(sender, e)
     End Sub
     Private Sub btnNotify2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNotify2.Click
         ShowPanel(pnlEatMeal)

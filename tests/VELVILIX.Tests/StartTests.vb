@@ -21,12 +21,13 @@ Public Class StartTests
             Dim Chart As Graph = f.Controls.OfType(Of Graph)().Single()
             Assert.Equal(New Drawing.Rectangle(10, 70, 220, 180), Chart.Bounds)
             Chart.DrawWeekly()
-            ' The target band, 90 to 150, is green; above and below it is yellow.
+            ' The target band, 90 to 150 at y=30 to y=90, is green; above and below it is yellow.
             Using Shot As New Drawing.Bitmap(220, 180)
                 Using g As Drawing.Graphics = Drawing.Graphics.FromImage(Shot)
                     g.CopyFromScreen(Chart.PointToScreen(Drawing.Point.Empty), Drawing.Point.Empty, Shot.Size)
                 End Using
-                Assert.Equal(Drawing.Color.Lime.ToArgb(), Shot.GetPixel(100, 60).ToArgb())
+                Assert.Equal(Drawing.Color.Lime.ToArgb(), Shot.GetPixel(100, 35).ToArgb())
+                Assert.Equal(Drawing.Color.Lime.ToArgb(), Shot.GetPixel(100, 85).ToArgb())
                 Assert.Equal(Drawing.Color.Yellow.ToArgb(), Shot.GetPixel(100, 25).ToArgb())
                 Assert.Equal(Drawing.Color.Yellow.ToArgb(), Shot.GetPixel(100, 100).ToArgb())
             End Using

@@ -16,6 +16,33 @@ Module UI
         Return f.Controls.OfType(Of Panel)().First(Function(p) p.Visible AndAlso p.Location.IsEmpty)
     End Function
 
+    ''' <summary>Types Text into Box as keystrokes (WM_CHAR), through the box's own key handling.</summary>
+    Sub Type(ByVal Box As TextBox, ByVal Text As String)
+        For Each c As Char In Text
+            Send(Box, &H102, AscW(c))
+        Next
+    End Sub
+
+    ''' <summary>Presses Key in Box (WM_KEYDOWN).</summary>
+    Sub Press(ByVal Box As TextBox, ByVal Key As Keys)
+        Send(Box, &H100, Key)
+    End Sub
+
+    Private Sub Send(ByVal Box As TextBox, ByVal Msg As Integer, ByVal Param As Integer)
+        Dim m As Message = Message.Create(Box.Handle, Msg, New IntPtr(Param), IntPtr.Zero)
+        GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Box, New Object() {m})
+    End Sub
+
+    ''' <summary>Lets the form's timers run until Done holds, for five seconds at most.</summary>
+    Sub WaitFor(ByVal Done As Func(Of Boolean))
+        Dim Until As Date = Date.Now.AddSeconds(5)
+        While Not Done() AndAlso Date.Now < Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Assert.True(Done())
+    End Sub
+
     ''' <summary>
     ''' Runs Act and answers the message boxes it opens, in turn, with the buttons named in Answers.
     ''' Returns the text of each box; a box past the answers is closed unanswered.
