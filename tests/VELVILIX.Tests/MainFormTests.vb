@@ -111,9 +111,9 @@ Public Class MainFormTests
 
             ' Each drawing places the readings anew.
             Application.DoEvents()
-            Dim Before As Drawing.Bitmap = Shot(Chart)
+            Dim Before As Drawing.Bitmap = UI.Shot(Chart)
             Home.cbxLevelView.SelectedIndex = 1
-            Assert.NotEqual(Pixels(Before), Pixels(Shot(Chart)))
+            Assert.NotEqual(Pixels(Before), Pixels(UI.Shot(Chart)))
 
             Home.btnLevelsDone.PerformClick()
             Assert.Same(Home.pnlHome, UI.Front(Home))
@@ -250,14 +250,6 @@ Public Class MainFormTests
             Next
         End Using
     End Sub
-
-    Private Function Shot(ByVal c As Control) As Drawing.Bitmap
-        Dim Bmp As New Drawing.Bitmap(c.Width, c.Height)
-        Using g As Drawing.Graphics = Drawing.Graphics.FromImage(Bmp)
-            g.CopyFromScreen(c.PointToScreen(Drawing.Point.Empty), Drawing.Point.Empty, Bmp.Size)
-        End Using
-        Return Bmp
-    End Function
 
     Private Function Pixels(ByVal Bmp As Drawing.Bitmap) As String
         Dim s As New Text.StringBuilder

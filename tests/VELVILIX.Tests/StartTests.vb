@@ -22,10 +22,7 @@ Public Class StartTests
             Assert.Equal(New Drawing.Rectangle(10, 70, 220, 180), Chart.Bounds)
             Chart.DrawWeekly()
             ' The target band, 90 to 150 at y=30 to y=90, is green; above and below it is yellow.
-            Using Shot As New Drawing.Bitmap(220, 180)
-                Using g As Drawing.Graphics = Drawing.Graphics.FromImage(Shot)
-                    g.CopyFromScreen(Chart.PointToScreen(Drawing.Point.Empty), Drawing.Point.Empty, Shot.Size)
-                End Using
+            Using Shot As Drawing.Bitmap = UI.Shot(Chart)
                 Assert.Equal(Drawing.Color.Lime.ToArgb(), Shot.GetPixel(100, 35).ToArgb())
                 Assert.Equal(Drawing.Color.Lime.ToArgb(), Shot.GetPixel(100, 85).ToArgb())
                 Assert.Equal(Drawing.Color.Yellow.ToArgb(), Shot.GetPixel(100, 25).ToArgb())

@@ -43,6 +43,15 @@ Module UI
         Assert.True(Done())
     End Sub
 
+    ''' <summary>What the screen shows of c.</summary>
+    Function Shot(ByVal c As Control) As Drawing.Bitmap
+        Dim Bmp As New Drawing.Bitmap(c.Width, c.Height)
+        Using g As Drawing.Graphics = Drawing.Graphics.FromImage(Bmp)
+            g.CopyFromScreen(c.PointToScreen(Drawing.Point.Empty), Drawing.Point.Empty, Bmp.Size)
+        End Using
+        Return Bmp
+    End Function
+
     ''' <summary>
     ''' Runs Act and answers the message boxes it opens, in turn, with the buttons named in Answers.
     ''' Returns the text of each box; a box past the answers is closed unanswered.
