@@ -54,7 +54,8 @@ Module UI
 
     ''' <summary>
     ''' Runs Act and answers the message boxes it opens, in turn, with the buttons named in Answers.
-    ''' Returns the text of each box; a box past the answers is closed unanswered.
+    ''' Returns the text of each box; a box past the answers is closed unanswered. Under Mono a
+    ''' message box is a form of its own, whose text is kept in its field msgbox_text.
     ''' </summary>
     Function Answering(ByVal Act As Action, ByVal ParamArray Answers() As String) As List(Of String)
         Dim Said As New List(Of String)
