@@ -16,24 +16,25 @@ Public Class Graph
     Dim g As Graphics = Me.CreateGraphics
     g.Clear(Color.White)
     'draw colors
-    g.FillRectangle(New SolidBrush(Color.Lime), 15, 180 - Max, Me.Width - 15, Max - Min)
+    g.FillRectangle(Brushes.Lime, 15, 180 - Max, Me.Width - 15, Max - Min)
     ' This ends at 180-Max, directly above the green band.
-    g.FillRectangle(New SolidBrush(Color.Yellow), 15, 20, Me.Width - 15, 180 - Max - 20)
+    g.FillRectangle(Brushes.Yellow, 15, 20, Me.Width - 15, 180 - Max - 20)
     ' This starts at 180-Min, directly below the green band.
-    g.FillRectangle(New SolidBrush(Color.Yellow), 15, 180 - Max + (Max - Min), Me.Width - 15, 30)
+    g.FillRectangle(Brushes.Yellow, 15, 180 - Max + (Max - Min), Me.Width - 15, 30)
     ' draw the Y axis
-    g.DrawLine(New Pen(Color.Gray), 15, 0, 15, Height - 15)
+    g.DrawLine(Pens.Gray, 15, 0, 15, Height - 15)
     For i As Integer = 1 To 18
       ' Labels sit at y=180-value: "10" at y=170, "180" at y=0.
-      g.DrawString(10 * i, Me.Font, New SolidBrush(Color.Black), 0, 180 - 10 * i)
+      g.DrawString(10 * i, Me.Font, Brushes.Black, 0, 180 - 10 * i)
     Next
     ' draw the X axis
-    g.DrawLine(New Pen(Color.Gray), 15, Height - 15, 220, Height - 15)
+    g.DrawLine(Pens.Gray, 15, Height - 15, 220, Height - 15)
 
     For i As Integer = 1 To 7
       'draw each days of the week label
-      g.DrawString(Days(i - 1).ToString, Me.Font, New SolidBrush(Color.Black), i * 30 - 10, 170)
+      g.DrawString(Days(i - 1).ToString, Me.Font, Brushes.Black, i * 30 - 10, 170)
     Next
+    g.Dispose()
 
   End Sub
 
@@ -45,16 +46,17 @@ Public Class Graph
     g = Me.CreateGraphics
 
     Dim Rando As New Random
-    Dim p As New Pen(Color.Crimson)
+    Dim p As Pen = Pens.Crimson
 
     ' Passes 90 as Min and 150 as Max, so the green band spans y=30 to y=90.
     DrawWeeklyAxes(Max, min)
 
     For i As Integer = 0 To 6
       'draw each random data point
-      Dim Point As Integer = (Me.Height - (Max + (Rando.Next Mod (min - Max))))
-      g.FillEllipse(New SolidBrush(Color.Black), 20 + 30 * (i), Point, 3, 3)
+      Dim Point As Integer = (180 - (Max + (Rando.Next Mod (min - Max))))
+      g.FillEllipse(Brushes.Black, 20 + 30 * (i), Point, 3, 3)
     Next
+    g.Dispose()
 
   End Sub
 

@@ -135,7 +135,7 @@ Partial Public Class MainForm
             Case Keys.Up
                 tbxCarbs.Text = Integer.Parse(tbxCarbs.Text) + 1
             Case Keys.Down
-                tbxCarbs.Text = Integer.Parse(tbxCarbs.Text) - 1
+                If btnCarbsDown.Enabled Then tbxCarbs.Text = Integer.Parse(tbxCarbs.Text) - 1
             Case Keys.Enter
                 cbxMealType.Focus()
         End Select

@@ -28,6 +28,19 @@ Public Class StartTests
                 Assert.Equal(Drawing.Color.Yellow.ToArgb(), Shot.GetPixel(100, 25).ToArgb())
                 Assert.Equal(Drawing.Color.Yellow.ToArgb(), Shot.GetPixel(100, 100).ToArgb())
             End Using
+
+            ' The readings, 90 to 150, fall in the target band whatever the chart's height.
+            Chart.Height = 120
+            Chart.DrawWeekly()
+            Using Shot As Drawing.Bitmap = UI.Shot(Chart)
+                For x As Integer = 51 To 201 Step 30
+                    Dim Dot As Integer = x
+                    Dim Ys = Enumerable.Range(0, 120).Where(Function(y) Shot.GetPixel(Dot, y).GetBrightness() < 0.25).ToList()
+                    Assert.NotEmpty(Ys)
+                    Assert.InRange(Ys.Min(), 30, 93)
+                    Assert.InRange(Ys.Max(), 30, 93)
+                Next
+            End Using
         End Using
     End Sub
 
