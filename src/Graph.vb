@@ -32,7 +32,7 @@ Public Class Graph
 
     For i As Integer = 1 To 7
       'draw each days of the week label
-      g.DrawString(Days(i - 1).ToString, Me.Font, Brushes.Black, i * 30 - 10, 170)
+      g.DrawString(Days(i - 1), Me.Font, Brushes.Black, i * 30 - 10, 170)
     Next
     g.Dispose()
 
@@ -41,20 +41,19 @@ Public Class Graph
   'Example of how to draw a random sensor reading between min and max
   Public Sub DrawWeekly()
     Dim g As Graphics
-    Dim min As Integer = 150
-    Dim Max As Integer = 90
+    Dim Max As Integer = 150
+    Dim Min As Integer = 90
     g = Me.CreateGraphics
 
     Dim Rando As New Random
-    Dim p As Pen = Pens.Crimson
 
-    ' Passes 90 as Min and 150 as Max, so the green band spans y=30 to y=90.
-    DrawWeeklyAxes(Max, min)
+    ' The green band spans y=30 to y=90.
+    DrawWeeklyAxes(Min, Max)
 
     For i As Integer = 0 To 6
       'draw each random data point
-      Dim Point As Integer = (180 - (Max + (Rando.Next Mod (min - Max))))
-      g.FillEllipse(Brushes.Black, 20 + 30 * (i), Point, 3, 3)
+      Dim Y As Integer = (180 - (Min + (Rando.Next Mod (Max - Min))))
+      g.FillEllipse(Brushes.Black, 20 + 30 * (i), Y, 3, 3)
     Next
     g.Dispose()
 
