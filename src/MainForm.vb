@@ -10,15 +10,15 @@ Partial Public Class MainForm
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
-        Test = New Graph
-        Test.Location = New Point(50, 50)
-        Test.Visible = True
-        Me.Controls.Add(Test)
+        LevelsGraph = New Graph
+        LevelsGraph.Location = New Point(50, 50)
+        LevelsGraph.Visible = True
+        Me.Controls.Add(LevelsGraph)
 
     End Sub
 
     Public Backup As System.Windows.Forms.Menu
-    Private Test As Graph
+    Private LevelsGraph As Graph
 
     Public BolusRatio As Setup2.BolusFormula
     Public Levels As Setup2.LevelInfo
@@ -273,13 +273,13 @@ Partial Public Class MainForm
     'view my levels button
     'ShowGraph is separate because it is also called when attaching or viewing a graph for a message
     Private Sub ShowGraph()
-        Test.Size = New System.Drawing.Size(220, 180)
-        Test.Location = New Point(10, 70)
+        LevelsGraph.Size = New System.Drawing.Size(220, 180)
+        LevelsGraph.Location = New Point(10, 70)
 
-        Test.Font = New Font("Tahoma", 8, FontStyle.Regular)
-        Test.Show()
-        Test.BringToFront()
-        Test.DrawWeekly()
+        LevelsGraph.Font = New Font("Tahoma", 8, FontStyle.Regular)
+        LevelsGraph.Show()
+        LevelsGraph.BringToFront()
+        LevelsGraph.DrawWeekly()
     End Sub
 
     Private Sub btnViewLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewLevel.Click
@@ -290,7 +290,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub cbxLevelView_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxLevelView.SelectedIndexChanged
-        Test.DrawWeekly()
+        LevelsGraph.DrawWeekly()
     End Sub
 
     'done button
