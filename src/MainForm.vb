@@ -46,9 +46,9 @@ Partial Public Class MainForm
         CurrentSchedule = DailySchedule.DefaultSchedule
         ' The message screen shows the doctor's address also when Send this Graph opens it.
         tbxMessageEmail.Text = DoctorsInfo.Email
-        Dim tempEn As System.Collections.IEnumerator = DailySchedule.Schedules.Keys.GetEnumerator
-        While tempEn.MoveNext
-            lbxSchedules.Items.Add(tempEn.Current)
+        Dim ScheduleNames As System.Collections.IEnumerator = DailySchedule.Schedules.Keys.GetEnumerator
+        While ScheduleNames.MoveNext
+            lbxSchedules.Items.Add(ScheduleNames.Current)
         End While
 
         ' This is set only after all fields are assigned, which opens the carbs handler.
@@ -79,8 +79,7 @@ Partial Public Class MainForm
 
 
     Private Sub ShowMenu()
-        ' Backup is declared as Menu but holds the form's MainMenu.
-        Menu = CType(Backup, MainMenu)
+        Menu = Backup
     End Sub
 
     Private Sub HideMenu()
@@ -97,17 +96,10 @@ Partial Public Class MainForm
         'don't have access to database, so just use 40
         'set label as well
         'show meal controls
-        Dim MyTop, MyBottom As Integer
         ' Index 0 is "Other", the first meal type in the designer list.
         cbxMealType.SelectedIndex = 0
 
-        MyTop = BolusRatio.Top
-        MyBottom = BolusRatio.Bottom
-
-        Dim blah As Double
-
-        blah = 40 * (MyTop / MyBottom)
-        lblDose.Text = blah & " units"
+        lblDose.Text = 40 * (BolusRatio.Top / BolusRatio.Bottom) & " units"
         lblDoseLong.Text = 40 & " " & " grams of carbs times " & BolusRatio.Top & " / " & BolusRatio.Bottom
         ' Assigning a new value raises TextChanged, which recomputes the labels and sets the
         ' Deliver and Down button states. Text that is 40 already has them set for it since InitializeData.
@@ -162,8 +154,6 @@ Partial Public Class MainForm
             btnDeliver.Enabled = False
         End If
 
-        Dim MyTop, MyBottom As Integer
-        Dim lblCarbs As Double
         Dim CarbAmount As Integer = 0
         Try
             CarbAmount = Integer.Parse(tbxCarbs.Text)
@@ -184,14 +174,9 @@ Partial Public Class MainForm
             btnDeliver.Enabled = False
         End If
 
-        MyTop = BolusRatio.Top
-        MyBottom = BolusRatio.Bottom
-
         ' VB "/" divides Integers as Double, so the ratio is not truncated. For example, 40 g with
         ' Top 1 and Bottom 10 gives 40 * 0.1 = 4 units.
-        lblCarbs = CarbAmount * (MyTop / MyBottom)
-
-        lblDose.Text = lblCarbs & " units"
+        lblDose.Text = CarbAmount * (BolusRatio.Top / BolusRatio.Bottom) & " units"
         lblDoseLong.Text = CarbAmount & " grams of carbs times " & BolusRatio.Top & " / " & BolusRatio.Bottom
     End Sub
 
@@ -231,7 +216,7 @@ Partial Public Class MainForm
         Dim msgresult As MsgBoxResult
         msgresult = MsgBox("Apply this schedule: " & vbCrLf & "New Schedule: " & lbxSchedules.SelectedItem & vbCrLf & "New Basal Rate: " & DailySchedule.Schedules.Item(lbxSchedules.SelectedItem), MsgBoxStyle.YesNoCancel, "Confirm Schedule Change")
         If msgresult = MsgBoxResult.Yes Then
-            CurrentSchedule = CType(lbxSchedules.SelectedItem, String)
+            CurrentSchedule = lbxSchedules.SelectedItem
             ShowPanel(pnlHome)
         End If
 
